@@ -61,7 +61,7 @@ Public Class Form1
     'Unicode to Hex
     Private Function StringToSHA512(ByVal content As String) As String
         Dim hash As New System.Security.Cryptography.SHA512Managed
-        Dim hashBytes() As Byte = System.Text.Encoding.ASCII.GetBytes(content)
+        Dim hashBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(content)
         Dim hashValue() As Byte = hash.ComputeHash(hashBytes)
         Dim hex As String = Nothing
         For Each hashByte As Byte In hashValue
@@ -72,7 +72,7 @@ Public Class Form1
 
     Private Function StringToSHA384(ByVal content As String) As String
         Dim hash As New System.Security.Cryptography.SHA384Managed
-        Dim hashBytes() As Byte = System.Text.Encoding.ASCII.GetBytes(content)
+        Dim hashBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(content)
         Dim hashValue() As Byte = hash.ComputeHash(hashBytes)
         Dim hex As String = Nothing
         For Each hashByte As Byte In hashValue
@@ -83,7 +83,7 @@ Public Class Form1
 
     Private Function StringToSHA256(ByVal content As String) As String
         Dim hash As New System.Security.Cryptography.SHA256Managed
-        Dim hashBytes() As Byte = System.Text.Encoding.ASCII.GetBytes(content)
+        Dim hashBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(content)
         Dim hashValue() As Byte = hash.ComputeHash(hashBytes)
         Dim hex As String = Nothing
         For Each hashByte As Byte In hashValue
@@ -93,7 +93,7 @@ Public Class Form1
     End Function
     Private Function StringToSHA1(ByVal content As String) As String
         Dim hash As New System.Security.Cryptography.SHA1Managed
-        Dim hashBytes() As Byte = System.Text.Encoding.ASCII.GetBytes(content)
+        Dim hashBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(content)
         Dim hashValue() As Byte = hash.ComputeHash(hashBytes)
         Dim hex As String = Nothing
         For Each hashByte As Byte In hashValue
@@ -104,7 +104,7 @@ Public Class Form1
 
     Private Function StringToRIPEMD160(ByVal content As String) As String
         Dim hash As New System.Security.Cryptography.RIPEMD160Managed
-        Dim hashBytes() As Byte = System.Text.Encoding.ASCII.GetBytes(content)
+        Dim hashBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(content)
         Dim hashValue() As Byte = hash.ComputeHash(hashBytes)
         Dim hex As String = Nothing
         For Each hashByte As Byte In hashValue
@@ -114,8 +114,8 @@ Public Class Form1
     End Function
 
     Private Function StringToMACTripleDES(ByVal content As String) As String
-        Dim hash As New System.Security.Cryptography.MACTripleDES
-        Dim hashBytes() As Byte = System.Text.Encoding.ASCII.GetBytes(content)
+        Dim hash As New System.Security.Cryptography.MACTripleDES(Me.Hash.ComputeHash(Encoding.ASCII.GetBytes("")))
+        Dim hashBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(content)
         Dim hashValue() As Byte = hash.ComputeHash(hashBytes)
         Dim hex As String = Nothing
         For Each hashByte As Byte In hashValue
@@ -178,7 +178,7 @@ Public Class Form1
 
                 Dim binary As New StringBuilder
                 Dim binaryResult As String = Nothing
-                For Each character As Byte In Encoding.ASCII.GetBytes(TextBox1.Text)
+                For Each character As Byte In Encoding.UTF8.GetBytes(TextBox1.Text)
                     binary.Append(Convert.ToString(character, 2).PadLeft(8, "0"c))
                     binary.Append(" ")
                 Next
@@ -196,7 +196,7 @@ Public Class Form1
                 DES.Key = Hash.ComputeHash(Encoding.ASCII.GetBytes(InputBox("Please Enter Your Password For The Base64 String", "Password Required", ""))) 'Makes a password for the string
                 DES.Mode = Security.Cryptography.CipherMode.ECB
                 Dim DESEncrypter As System.Security.Cryptography.ICryptoTransform = DES.CreateEncryptor
-                Dim Buffer As Byte() = System.Text.Encoding.ASCII.GetBytes(TextBox1.Text)
+                Dim Buffer As Byte() = System.Text.Encoding.UTF8.GetBytes(TextBox1.Text)
                 RichTextBox2.Text = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length)) 'This encrypts the string into the second box in Base64 and transforms it 
             Catch ex As Exception 'Catches any errors
                 MessageBox.Show("The Following Errors Occurred During The Operation " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error) 'This shows all the errors
@@ -210,7 +210,7 @@ Public Class Form1
                 DES.Key = Hash.ComputeHash(Encoding.ASCII.GetBytes("")) 'Makes a password for the string
                 DES.Mode = Security.Cryptography.CipherMode.ECB
                 Dim DESEncrypter As System.Security.Cryptography.ICryptoTransform = DES.CreateEncryptor
-                Dim Buffer As Byte() = System.Text.Encoding.ASCII.GetBytes(TextBox1.Text)
+                Dim Buffer As Byte() = System.Text.Encoding.UTF8.GetBytes(TextBox1.Text)
                 RichTextBox2.Text = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length)) 'This encrypts the string into the second box in Base64 and transforms it 
             Catch ex As Exception 'Catches any errors
                 MessageBox.Show("The Following Errors Occurred During The Operation " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error) 'This shows all the errors
@@ -261,11 +261,11 @@ Public Class Form1
         If ComboBox2.Text = "Binary" Then
             Try 'Try catches any potential errors that could be thrown
                 Dim temp As String = System.Text.RegularExpressions.Regex.Replace(RichTextBox3.Text, "[^01]", "") 'Creates a temporary string which ignores everything other than '0's and '1's
-                Dim biBytes(CInt(temp.Length / 8 - 1)) As Byte : Dim biChars As String = Nothing 'Sets the binary bytes and binary chars
+                Dim biBytes(CInt(Math.Ceiling(temp.Length / 8)) - 1) As Byte : Dim biChars As String = Nothing 'Sets the binary bytes and binary chars
                 For i = 0 To biBytes.Length - 1 'Coverts every 8 binary chars into English
                     biBytes(i) = Convert.ToByte(temp.Substring(i * 8, 8), 2)
                 Next
-                biChars = Encoding.ASCII.GetString(biBytes)
+                biChars = Encoding.UTF8.GetString(biBytes)
                 RichTextBox4.Text = biChars
 
             Catch 'If it catches an error
@@ -280,7 +280,7 @@ Public Class Form1
                 DES.Mode = Security.Cryptography.CipherMode.ECB
                 Dim DESDecrypter As System.Security.Cryptography.ICryptoTransform = DES.CreateDecryptor
                 Dim Buffer As Byte() = Convert.FromBase64String(RichTextBox3.Text) 'This gets the convert string from base64 and gets it ready for decryption
-                RichTextBox4.Text = Encoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length)) 'This is the transform to decrypt the string in Base64
+                RichTextBox4.Text = Encoding.UTF8.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length)) 'This is the transform to decrypt the string in Base64
             Catch ex As Exception
                 MessageBox.Show("The Following Errors Occurred During The Operation " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error) 'This tells the user if there is an error either they typed something wrong or the base64 is corrupted
             End Try
@@ -292,7 +292,7 @@ Public Class Form1
                 DES.Mode = Security.Cryptography.CipherMode.ECB
                 Dim DESDecrypter As System.Security.Cryptography.ICryptoTransform = DES.CreateDecryptor
                 Dim Buffer As Byte() = Convert.FromBase64String(RichTextBox3.Text) 'This gets the convert string from base64 and gets it ready for decryption
-                RichTextBox4.Text = Encoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length)) 'This sends the transform handeler off to decrypt from Base64
+                RichTextBox4.Text = Encoding.UTF8.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length)) 'This sends the transform handeler off to decrypt from Base64
             Catch ex As Exception 'Catches any errors
                 MessageBox.Show("The Following Errors Occurred During The Operation " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error) 'This shows all the errors
             End Try

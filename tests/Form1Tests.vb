@@ -4,7 +4,10 @@ Public Class Form1Tests
     Public Shared ReadOnly Property Types As New TheoryData(Of String, String, String, String) From {
         {"Binary", "", "Hello World", "01001000 01100101 01101100 01101100 01101111 00100000 01010111 01101111 01110010 01101100 01100100"},
         {"Base64", "secret", "Hello World", "mw36Qi90PsGaQ0OYoLWDIg=="},
-        {"Base64 (Without Password)", "", "Hello World", "HE48IYNjpHX2pwT7zTStSg=="}}
+        {"Base64 (Without Password)", "", "Hello World", "HE48IYNjpHX2pwT7zTStSg=="},
+        {"Binary", "", "café", "01100011 01100001 01100110 11000011 10101001"},
+        {"Base64", "secret", "café", "EY++3H5v5OI="},
+        {"Base64 (Without Password)", "", "café", "JD+LxR/u4sE="}}
 
     <Theory, MemberData(NameOf(Types))>
     Sub EncryptsAString(ByVal type As String, ByVal password As String, ByVal plain As String, ByVal encrypted As String)
@@ -49,21 +52,21 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    ' MACTripleDES takes a new random key each time: only its form is known.
+    ' The text is read as UTF-8; MACTripleDES is keyed as Base64 (Without Password) is.
     <Theory>
-    <InlineData("Message Digest Algorithm 5", "900150983CD24FB0D6963F7D28E17F72")>
-    <InlineData("SHA 512", "ddaf35a193617abacc417349ae20413112e6fa4e89a97ea20a9eeee64b55d39a2192992a274fc1a836ba3c23a3feebbd454d4423643ce80e2a9ac94fa54ca49f")>
-    <InlineData("SHA 384", "cb00753f45a35e8bb5a03d699ac65007272c32ab0eded1631a8b605a43ff5bed8086072ba1e7cc2358baeca134c825a7")>
-    <InlineData("SHA 256", "ba7816bf8f01cfea414140de5dae2223b00361a396177a9cb410ff61f20015ad")>
-    <InlineData("SHA 1", "a9993e364706816aba3e25717850c26c9cd0d89d")>
-    <InlineData("RIPEMD160", "8eb208f7e05d987a9b044a8e98c6b087f15a0bfc")>
-    <InlineData("MACTripleDES", "[0-9a-f]{16}")>
+    <InlineData("Message Digest Algorithm 5", "07117FE4A1EBD544965DC19573183DA2")>
+    <InlineData("SHA 512", "0c9dac7fe613719170790f08a5f7b9f5ef876c7b57ff429074bf417969c2c54107d924daf5e706568afca4712d91da1cfdf77588d76403a845177e23e3aeb8ce")>
+    <InlineData("SHA 384", "286ef187ce8fa0c9b3096a918ec6c4c96cb825267802c44f4e0d765728da7b1baf026fc292e273124d886911737e3689")>
+    <InlineData("SHA 256", "850f7dc43910ff890f8879c0ed26fe697c93a067ad93a7d50f466a7028a9bf4e")>
+    <InlineData("SHA 1", "f424452a9673918c6f09b0cdd35b20be8e6ae7d7")>
+    <InlineData("RIPEMD160", "5770c494b5bc1539de31a2bea4a55928a6a534f0")>
+    <InlineData("MACTripleDES", "7ffa780c424d007c")>
     Sub ComputesAStringsHash(ByVal type As String, ByVal hash As String)
         Using main As Form1 = ShowForm1(2)
-            main.MD5SUMOF.Text = "abc"
+            main.MD5SUMOF.Text = "café"
             main.ComboBox323.Text = type
             main.ButtonX3.PerformClick()
-            Assert.Matches("^" & hash & "$", main.MD5SUM.Text)
+            Assert.Equal(hash, main.MD5SUM.Text)
         End Using
     End Sub
 
