@@ -30,7 +30,7 @@ Partial Class Form1
         Me.RichTextBox3 = New ComponentFactory.Krypton.Toolkit.KryptonRichTextBox()
         Me.KryptonLabel5 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.KryptonLabel4 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.ComboBox323 = New ComponentFactory.Krypton.Toolkit.KryptonComboBox()
+        Me.ComboBox3 = New ComponentFactory.Krypton.Toolkit.KryptonComboBox()
         Me.MD5SUM = New ComponentFactory.Krypton.Toolkit.KryptonRichTextBox()
         Me.MD5SUMOF = New ComponentFactory.Krypton.Toolkit.KryptonRichTextBox()
         Me.KryptonLabel9 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
@@ -75,7 +75,7 @@ Partial Class Form1
         Me.SuperTabItem1 = New DevComponents.DotNetBar.SuperTabItem()
         Me.StyleManager1 = New DevComponents.DotNetBar.StyleManager(Me.components)
         CType(Me.ComboBox2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ComboBox323, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ComboBox3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ComboBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SuperTabControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuperTabControl1.SuspendLayout()
@@ -139,16 +139,16 @@ Partial Class Form1
         Me.KryptonLabel4.TabIndex = 0
         Me.KryptonLabel4.Values.Text = "String To Be Decrypted"
         '
-        'ComboBox323
+        'ComboBox3
         '
-        Me.ComboBox323.DropDownWidth = 347
-        Me.ComboBox323.Items.AddRange(New Object() {"Message Digest Algorithm 5", "SHA 512", "SHA 384", "SHA 256", "SHA 1", "RIPEMD160", "MACTripleDES"})
-        Me.ComboBox323.Location = New System.Drawing.Point(13, 302)
-        Me.ComboBox323.Name = "ComboBox323"
-        Me.ComboBox323.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Black
-        Me.ComboBox323.Size = New System.Drawing.Size(347, 21)
-        Me.ComboBox323.TabIndex = 9
-        Me.ComboBox323.Text = "Select Hashing Type"
+        Me.ComboBox3.DropDownWidth = 347
+        Me.ComboBox3.Items.AddRange(New Object() {"Message Digest Algorithm 5", "SHA 512", "SHA 384", "SHA 256", "SHA 1", "RIPEMD160", "MACTripleDES"})
+        Me.ComboBox3.Location = New System.Drawing.Point(13, 302)
+        Me.ComboBox3.Name = "ComboBox3"
+        Me.ComboBox3.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Black
+        Me.ComboBox3.Size = New System.Drawing.Size(347, 21)
+        Me.ComboBox3.TabIndex = 9
+        Me.ComboBox3.Text = "Select Hashing Type"
         '
         'MD5SUM
         '
@@ -307,7 +307,7 @@ Partial Class Form1
         '
         Me.SuperTabControlPanel3.Controls.Add(Me.ButtonX3)
         Me.SuperTabControlPanel3.Controls.Add(Me.BubbleBar3)
-        Me.SuperTabControlPanel3.Controls.Add(Me.ComboBox323)
+        Me.SuperTabControlPanel3.Controls.Add(Me.ComboBox3)
         Me.SuperTabControlPanel3.Controls.Add(Me.MD5SUMOF)
         Me.SuperTabControlPanel3.Controls.Add(Me.KryptonLabel7)
         Me.SuperTabControlPanel3.Controls.Add(Me.KryptonLabel8)
@@ -638,7 +638,7 @@ Partial Class Form1
         Me.Name = "Form1"
         Me.Text = "CryptX - PRO"
         CType(Me.ComboBox2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ComboBox323, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ComboBox3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ComboBox1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SuperTabControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SuperTabControl1.ResumeLayout(False)
@@ -674,7 +674,7 @@ Partial Class Form1
     Friend WithEvents KryptonLabel8 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonLabel7 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonContextMenuCheckButton1 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuCheckButton
-    Friend WithEvents ComboBox323 As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents ComboBox3 As ComponentFactory.Krypton.Toolkit.KryptonComboBox
     Friend WithEvents KryptonContextMenu1 As ComponentFactory.Krypton.Toolkit.KryptonContextMenu
     Friend WithEvents KryptonContextMenuHeading1 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuHeading
     Friend WithEvents KryptonContextMenuCheckButton2 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuCheckButton

@@ -338,7 +338,7 @@ Public Class Form1
     End Sub
 
     Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
-        If ComboBox323.Text = "Message Digest Algorithm 5" Then
+        If ComboBox3.Text = "Message Digest Algorithm 5" Then
 
             Dim output As [Byte]()
             Dim sInputString As [String] = MD5SUMOF.Text
@@ -354,30 +354,30 @@ Public Class Form1
                 Exit Sub
             End Try
         End If
-        If ComboBox323.Text = "SHA 512" Then
+        If ComboBox3.Text = "SHA 512" Then
 
             MD5SUM.Text = StringToSHA512(MD5SUMOF.Text)
         End If
 
-        If ComboBox323.Text = "SHA 384" Then
+        If ComboBox3.Text = "SHA 384" Then
 
             MD5SUM.Text = StringToSHA384(MD5SUMOF.Text)
         End If
 
-        If ComboBox323.Text = "SHA 256" Then
+        If ComboBox3.Text = "SHA 256" Then
 
             MD5SUM.Text = StringToSHA256(MD5SUMOF.Text)
         End If
 
-        If ComboBox323.Text = "SHA 1" Then
+        If ComboBox3.Text = "SHA 1" Then
 
             MD5SUM.Text = StringToSHA1(MD5SUMOF.Text)
         End If
-        If ComboBox323.Text = "RIPEMD160" Then
+        If ComboBox3.Text = "RIPEMD160" Then
 
             MD5SUM.Text = StringToRIPEMD160(MD5SUMOF.Text)
         End If
-        If ComboBox323.Text = "MACTripleDES" Then
+        If ComboBox3.Text = "MACTripleDES" Then
 
             MD5SUM.Text = StringToMACTripleDES(MD5SUMOF.Text)
         End If

@@ -64,7 +64,7 @@ Public Class Form1Tests
     Sub ComputesAStringsHash(ByVal type As String, ByVal hash As String)
         Using main As Form1 = ShowForm1(2)
             main.MD5SUMOF.Text = "café"
-            main.ComboBox323.Text = type
+            main.ComboBox3.Text = type
             main.ButtonX3.PerformClick()
             Assert.Equal(hash, main.MD5SUM.Text)
         End Using
