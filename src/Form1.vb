@@ -38,15 +38,12 @@ Public Class Form1
     Private Sub KryptonDropButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         
         Dim output As [Byte]()
-        Dim sInputString As [String] = MD5SUMOF.Text
         ' Here's the native way to do it:
         Try
-            Dim bytesToHash As [Byte]() = Encoding.UTF8.GetBytes(sInputString)
+            Dim bytesToHash As [Byte]() = Encoding.UTF8.GetBytes(MD5SUMOF.Text)
             Dim provider As New MD5CryptoServiceProvider()
             output = provider.ComputeHash(bytesToHash)
-            Dim wellFormedHash As String = Replace(BitConverter.ToString(output), "-", "")
-
-            MD5SUM.Text = wellFormedHash
+            MD5SUM.Text = Replace(BitConverter.ToString(output), "-", "")
         Catch
         End Try
         
@@ -177,13 +174,11 @@ Public Class Form1
             If TextBox1.Text <> "" Then
 
                 Dim binary As New StringBuilder
-                Dim binaryResult As String = Nothing
                 For Each character As Byte In Encoding.UTF8.GetBytes(TextBox1.Text)
                     binary.Append(Convert.ToString(character, 2).PadLeft(8, "0"c))
                     binary.Append(" ")
                 Next
-                binaryResult = binary.ToString.Substring(0, binary.ToString.Length - 1)
-                RichTextBox2.Text = binaryResult
+                RichTextBox2.Text = binary.ToString.Substring(0, binary.ToString.Length - 1)
 
 
             Else
@@ -261,12 +256,11 @@ Public Class Form1
         If ComboBox2.Text = "Binary" Then
             Try 'Try catches any potential errors that could be thrown
                 Dim temp As String = System.Text.RegularExpressions.Regex.Replace(RichTextBox3.Text, "[^01]", "") 'Creates a temporary string which ignores everything other than '0's and '1's
-                Dim biBytes(CInt(Math.Ceiling(temp.Length / 8)) - 1) As Byte : Dim biChars As String = Nothing 'Sets the binary bytes and binary chars
+                Dim biBytes(CInt(Math.Ceiling(temp.Length / 8)) - 1) As Byte 'Sets the binary bytes
                 For i = 0 To biBytes.Length - 1 'Coverts every 8 binary chars into English
                     biBytes(i) = Convert.ToByte(temp.Substring(i * 8, 8), 2)
                 Next
-                biChars = Encoding.UTF8.GetString(biBytes)
-                RichTextBox4.Text = biChars
+                RichTextBox4.Text = Encoding.UTF8.GetString(biBytes)
 
             Catch 'If it catches an error
                 MsgBox("Unrecognised Binary Form, Please Try Again With Input Consisting Only Of '0' And '1'", MsgBoxStyle.Critical, "Form Error") 'Tell the user something went wrong
@@ -341,15 +335,12 @@ Public Class Form1
         If ComboBox3.Text = "Message Digest Algorithm 5" Then
 
             Dim output As [Byte]()
-            Dim sInputString As [String] = MD5SUMOF.Text
             ' Here's the native way to do it:
             Try
-                Dim bytesToHash As [Byte]() = Encoding.UTF8.GetBytes(sInputString)
+                Dim bytesToHash As [Byte]() = Encoding.UTF8.GetBytes(MD5SUMOF.Text)
                 Dim provider As New MD5CryptoServiceProvider()
                 output = provider.ComputeHash(bytesToHash)
-                Dim wellFormedHash As String = Replace(BitConverter.ToString(output), "-", "")
-
-                MD5SUM.Text = wellFormedHash
+                MD5SUM.Text = Replace(BitConverter.ToString(output), "-", "")
             Catch
                 Exit Sub
             End Try
